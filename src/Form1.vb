@@ -26,9 +26,14 @@ Public Class Form1
         ' reset.
         Static sngTotal As Single
 
-        ' CSng throws on empty or non-numeric text, before any label or the total changes.
-        sngHours = CSng(txtH.Text)
-        sngRate = CSng(txtR.Text)
+        ' Empty or non-numeric text asks for numbers, before any label or the total changes.
+        Try
+            sngHours = CSng(txtH.Text)
+            sngRate = CSng(txtR.Text)
+        Catch ex As InvalidCastException
+            MsgBox("Please enter numbers for hours worked and hourly rate.")
+            Exit Sub
+        End Try
         ' For example, 40 hours at 12.5 gives 500 gross, 100 tax and 400 net.
         sngGross = sngHours * sngRate
         sngTaxAmount = sngTaxRate * sngGross

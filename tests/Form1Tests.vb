@@ -67,10 +67,19 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub NonNumericHoursThrowBeforeAnythingChanges()
-        Using form As Form = ShownForm()
+    Public Sub NonNumericHoursAskForNumbersAndChangeNothing()
+        Using form As Form = ShownForm(), closer As New System.Windows.Forms.Timer With {.Interval = 200}
+            Dim prompted As Boolean = False
+            ' The prompt is modal: close it from its own message loop.
+            AddHandler closer.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                            If open IsNot form Then prompted = True : open.Close()
+                                        Next
+                                    End Sub
             Calculate(form, "40", "12.5")
-            Assert.Throws(Of InvalidCastException)(Sub() Calculate(form, "forty", "12.5"))
+            closer.Start()
+            Calculate(form, "forty", "12.5")
+            Assert.True(prompted)
             AssertShown(form, "500", "100", "400", "500")
         End Using
     End Sub
