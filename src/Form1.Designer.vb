@@ -27,7 +27,7 @@ Partial Class Form1
 	Friend WithEvents Label6 As System.Windows.Forms.Label
 	Friend WithEvents txtH As System.Windows.Forms.TextBox
 	Friend WithEvents txtR As System.Windows.Forms.TextBox
-	Friend WithEvents Button1 As System.Windows.Forms.Button
+	Friend WithEvents btnCalculate As System.Windows.Forms.Button
 	Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents lblGross As System.Windows.Forms.Label
 	Friend WithEvents Label7 As System.Windows.Forms.Label
@@ -44,7 +44,7 @@ Partial Class Form1
 		Me.Label6 = New System.Windows.Forms.Label
 		Me.txtH = New System.Windows.Forms.TextBox
 		Me.txtR = New System.Windows.Forms.TextBox
-		Me.Button1 = New System.Windows.Forms.Button
+		Me.btnCalculate = New System.Windows.Forms.Button
 		Me.Button2 = New System.Windows.Forms.Button
 		Me.Label7 = New System.Windows.Forms.Label
 		Me.LblTotal = New System.Windows.Forms.Label
@@ -150,13 +150,13 @@ Partial Class Form1
 		Me.txtR.Text = ""
 		Me.txtR.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
 		'
-		'Button1
+		'btnCalculate
 		'
-		Me.Button1.Location = New System.Drawing.Point(29, 432)
-		Me.Button1.Name = "Button1"
-		Me.Button1.Size = New System.Drawing.Size(127, 79)
-		Me.Button1.TabIndex = 2
-		Me.Button1.Text = "Calculate Pay"
+		Me.btnCalculate.Location = New System.Drawing.Point(29, 432)
+		Me.btnCalculate.Name = "btnCalculate"
+		Me.btnCalculate.Size = New System.Drawing.Size(127, 79)
+		Me.btnCalculate.TabIndex = 2
+		Me.btnCalculate.Text = "Calculate Pay"
 		'
 		'Button2
 		'
@@ -192,7 +192,7 @@ Partial Class Form1
 		Me.Controls.Add(Me.LblTotal)
 		Me.Controls.Add(Me.Label7)
 		Me.Controls.Add(Me.Button2)
-		Me.Controls.Add(Me.Button1)
+		Me.Controls.Add(Me.btnCalculate)
 		Me.Controls.Add(Me.txtR)
 		Me.Controls.Add(Me.txtH)
 		Me.Controls.Add(Me.Label6)

@@ -20,7 +20,7 @@ Public Class Form1Tests
     Private Shared Sub Calculate(form As Form, hours As String, rate As String)
         form.Controls("txtH").Text = hours
         form.Controls("txtR").Text = rate
-        CType(form.Controls("Button1"), Button).PerformClick()
+        CType(form.Controls("btnCalculate"), Button).PerformClick()
     End Sub
 
     Private Shared Sub AssertShown(form As Form, gross As String, tax As String, net As String, total As String)
