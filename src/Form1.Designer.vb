@@ -28,7 +28,7 @@ Partial Class Form1
 	Friend WithEvents txtH As System.Windows.Forms.TextBox
 	Friend WithEvents txtR As System.Windows.Forms.TextBox
 	Friend WithEvents btnCalculate As System.Windows.Forms.Button
-	Friend WithEvents Button2 As System.Windows.Forms.Button
+	Friend WithEvents btnStop As System.Windows.Forms.Button
     Friend WithEvents lblGross As System.Windows.Forms.Label
 	Friend WithEvents Label7 As System.Windows.Forms.Label
 	Friend WithEvents LblTotal As System.Windows.Forms.Label
@@ -45,7 +45,7 @@ Partial Class Form1
 		Me.txtH = New System.Windows.Forms.TextBox
 		Me.txtR = New System.Windows.Forms.TextBox
 		Me.btnCalculate = New System.Windows.Forms.Button
-		Me.Button2 = New System.Windows.Forms.Button
+		Me.btnStop = New System.Windows.Forms.Button
 		Me.Label7 = New System.Windows.Forms.Label
 		Me.LblTotal = New System.Windows.Forms.Label
 		Me.SuspendLayout()
@@ -158,13 +158,13 @@ Partial Class Form1
 		Me.btnCalculate.TabIndex = 2
 		Me.btnCalculate.Text = "Calculate Pay"
 		'
-		'Button2
+		'btnStop
 		'
-		Me.Button2.Location = New System.Drawing.Point(257, 432)
-		Me.Button2.Name = "Button2"
-		Me.Button2.Size = New System.Drawing.Size(107, 79)
-		Me.Button2.TabIndex = 12
-		Me.Button2.Text = "Stop"
+		Me.btnStop.Location = New System.Drawing.Point(257, 432)
+		Me.btnStop.Name = "btnStop"
+		Me.btnStop.Size = New System.Drawing.Size(107, 79)
+		Me.btnStop.TabIndex = 12
+		Me.btnStop.Text = "Stop"
 		'
 		'Label7
 		'
@@ -191,7 +191,7 @@ Partial Class Form1
 		Me.ClientSize = New System.Drawing.Size(400, 667)
 		Me.Controls.Add(Me.LblTotal)
 		Me.Controls.Add(Me.Label7)
-		Me.Controls.Add(Me.Button2)
+		Me.Controls.Add(Me.btnStop)
 		Me.Controls.Add(Me.btnCalculate)
 		Me.Controls.Add(Me.txtR)
 		Me.Controls.Add(Me.txtH)

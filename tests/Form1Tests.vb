@@ -88,7 +88,7 @@ Public Class Form1Tests
     Public Sub StopClosesTheWindowAndEndsTheProgram()
         Dim program As Thread = Nothing
         Dim form As Form = StartProgram(program)
-        form.Invoke(New MethodInvoker(AddressOf CType(form.Controls("Button2"), Button).PerformClick))
+        form.Invoke(New MethodInvoker(AddressOf CType(form.Controls("btnStop"), Button).PerformClick))
         Assert.True(program.Join(10000))
         Assert.True(form.IsDisposed)
     End Sub
